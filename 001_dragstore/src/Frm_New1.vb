@@ -1,0 +1,3 @@
+Public Class Frm_New1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_New2
+
+End Class

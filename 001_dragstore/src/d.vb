@@ -1,0 +1,3 @@
+Public Class d
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

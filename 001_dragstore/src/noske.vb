@@ -1,0 +1,3 @@
+Public Class noske
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

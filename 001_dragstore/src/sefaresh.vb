@@ -1,0 +1,3 @@
+Public Class sefaresh
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class
