@@ -41,6 +41,8 @@ Friend Module Gui
                          Catch ex As Exception
                              failure = ex
                          Finally
+                             ' Mono's NotifyIcon does not join the form's components, so it is disposed here.
+                             If Forms.m_Frm_StartUp IsNot Nothing Then Forms.m_Frm_StartUp.NotifyIcon1.Dispose()
                              For Each field As Reflection.FieldInfo In Forms.GetType().GetFields()
                                  Dim form As Form = TryCast(field.GetValue(Forms), Form)
                                  If form IsNot Nothing Then form.Dispose()

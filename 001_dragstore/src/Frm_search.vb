@@ -68,8 +68,9 @@ Public Class Frm_search
                     Frm_New.DataGridView1.DataSource = ds.Tables("drags")
                 End If
         End Select
-        ' Hiding keeps this instance, so its ticks and text remain when it is shown again.
-        Me.Hide()
+        ' Closing a modal dialog only hides it and keeps this instance; unlike Hide, it also lets
+        ' Mono enable again the windows that ShowDialog disabled.
+        Me.Close()
     End Sub
 
     Private Sub CheckBox0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox0.CheckedChanged
