@@ -96,9 +96,9 @@ Namespace Global.System.Data.OleDb
             Return position < rows.Count
         End Function
 
-        Default Public ReadOnly Property Item(ByVal name As String) As Object
+        Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
-                Return rows(position)(name)
+                Return rows(position)(ordinal)
             End Get
         End Property
     End Class

@@ -1,22 +1,10 @@
 Public Class DrugTests
 
-    Private Shared Sub AddDrug(ByVal ParamArray fields As String())
-        WhenShown(Sub()
-                      Dim boxes As TextBox() = {Forms.Frm_New.TextBox1, Forms.Frm_New.TextBox2, Forms.Frm_New.TextBox3, Forms.Frm_New.TextBox4, Forms.Frm_New.TextBox5}
-                      For i As Integer = 0 To 4
-                          boxes(i).Text = fields(i)
-                      Next
-                      Answer(Sub() Forms.Frm_New.Button1.PerformClick())
-                      Forms.Frm_New.Close()
-                  End Sub)
-        Forms.Frm_StartUp.new_n_meno.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub AddedDrugIsInDrags()
         Gui.Run(Sub()
                     SignIn("admin", "admin")
-                    AddDrug("aspirin", "bayer", "10", "yes", "500")
+                    Save(Forms.Frm_New, Sub() Forms.Frm_StartUp.new_n_meno.PerformClick(), "aspirin", "bayer", "10", "yes", "500")
                     Dim row As DataRow = Query("select * from drags").Rows.Cast(Of DataRow)().Single()
                     Assert.Equal({"aspirin", "bayer", "10", "yes", "500"}, row.ItemArray.Skip(1).Select(Function(v) CStr(v)).ToArray())
                 End Sub)
@@ -26,13 +14,7 @@ Public Class DrugTests
     Public Sub EmptyNameSavesNothing()
         Gui.Run(Sub()
                     SignIn("admin", "admin")
-                    Dim message As String = Nothing
-                    WhenShown(Sub()
-                                  message = Answer(Sub() Forms.Frm_New.Button1.PerformClick())
-                                  Forms.Frm_New.Close()
-                              End Sub)
-                    Forms.Frm_StartUp.m3.PerformClick()
-                    Assert.Equal("نام دارو خالی است", message)
+                    Assert.Equal("نام دارو خالی است", Save(Forms.Frm_New, Sub() Forms.Frm_StartUp.m3.PerformClick(), "", "bayer", "10", "yes", "500"))
                     Assert.Equal(0, Query("select * from drags").Rows.Count)
                 End Sub)
     End Sub
@@ -57,9 +39,9 @@ Public Class DrugTests
     Public Sub SearchByStartOfNameOrByMakerShowsOnlyMatchingRows()
         Gui.Run(Sub()
                     SignIn("admin", "admin")
-                    AddDrug("aspirin", "bayer", "10", "yes", "500")
-                    AddDrug("amoxicillin", "pfizer", "5", "no", "900")
-                    AddDrug("asprin plus", "pfizer", "7", "no", "700")
+                    Save(Forms.Frm_New, Sub() Forms.Frm_StartUp.new_n_meno.PerformClick(), "aspirin", "bayer", "10", "yes", "500")
+                    Save(Forms.Frm_New, Sub() Forms.Frm_StartUp.new_n_meno.PerformClick(), "amoxicillin", "pfizer", "5", "no", "900")
+                    Save(Forms.Frm_New, Sub() Forms.Frm_StartUp.new_n_meno.PerformClick(), "asprin plus", "pfizer", "7", "no", "700")
                     Assert.Equal({"aspirin", "asprin plus"}, Search(0, "as"))
                     Assert.Equal({"amoxicillin", "asprin plus"}, Search(3, "pfi"))
                 End Sub)

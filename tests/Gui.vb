@@ -84,6 +84,25 @@ Friend Module Gui
         Forms.Frm_Login.Button1.PerformClick()
     End Sub
 
+    Public Function Boxes(ByVal form As Form, ByVal count As Integer) As TextBox()
+        Return Enumerable.Range(1, count).Select(Function(i) CType(form.Controls("TextBox" & i), TextBox)).ToArray()
+    End Function
+
+    ''' <summary>Opens the form as the menu or toolbar does, types the fields, presses ثبت and closes it; returns the message shown.</summary>
+    Public Function Save(ByVal form As Form, ByVal open As Action, ByVal ParamArray fields As String()) As String
+        Dim message As String = Nothing
+        WhenShown(Sub()
+                      Dim targets As TextBox() = Boxes(form, fields.Length)
+                      For i As Integer = 0 To fields.Length - 1
+                          targets(i).Text = fields(i)
+                      Next
+                      message = Answer(Sub() CType(form.Controls("Button1"), Button).PerformClick())
+                      form.Close()
+                  End Sub)
+        open()
+        Return message
+    End Function
+
     ''' <summary>Reads rows straight from the test's database.</summary>
     Public Function Query(ByVal sql As String) As DataTable
         Dim table As New DataTable

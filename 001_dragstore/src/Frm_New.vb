@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' Drug form: Button1 saves a new drug in add mode, Button6 opens Frm_search in search mode.
 ''' </summary>
@@ -9,15 +8,8 @@ Public Class Frm_New
             Msgbox_Custom("نام دارو خالی است", 1, 2, "ثبت دارو")
             Exit Sub
         End If
-
-        ' The database numbers codedrag; the ? placeholders take the boxes in column order.
-        ol_cm = New OleDbCommand("insert into drags (namedrag, company, mojudy, mashmul, price) values (?, ?, ?, ?, ?)", ol_cn)
-        ol_cm.Parameters.AddWithValue("@namedrag", TextBox1.Text)
-        ol_cm.Parameters.AddWithValue("@company", TextBox2.Text)
-        ol_cm.Parameters.AddWithValue("@mojudy", TextBox3.Text)
-        ol_cm.Parameters.AddWithValue("@mashmul", TextBox4.Text)
-        ol_cm.Parameters.AddWithValue("@price", TextBox5.Text)
-        ol_cm.ExecuteNonQuery()
+        ' The database numbers codedrag.
+        SaveRow("insert into drags (namedrag, company, mojudy, mashmul, price) values (?, ?, ?, ?, ?)", TextBox1, TextBox2, TextBox3, TextBox4, TextBox5)
         Msgbox_Custom("دارو ثبت شد", 1, 1, "ثبت دارو")
     End Sub
 

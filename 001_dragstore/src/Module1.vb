@@ -28,4 +28,31 @@ Module Module1
         Msgbox_Custom_Result = 0
         Frm_Msgbox.ShowDialog()
     End Sub
+
+    ''' <summary>
+    ''' Runs an insert on ol_cn whose ? placeholders take the boxes' texts in order.
+    ''' </summary>
+    Public Sub SaveRow(ByVal sql As String, ByVal ParamArray boxes As TextBox())
+        ol_cm = New OleDbCommand(sql, ol_cn)
+        For Each box As TextBox In boxes
+            ol_cm.Parameters.AddWithValue("?", box.Text)
+        Next
+        ol_cm.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a select on ol_cn for the record whose key is code and shows the columns after the
+    ''' key in the boxes, in order. False when no record has that key.
+    ''' </summary>
+    Public Function FindRow(ByVal sql As String, ByVal code As String, ByVal ParamArray boxes As TextBox()) As Boolean
+        ol_cm = New OleDbCommand(sql, ol_cn)
+        ol_cm.Parameters.AddWithValue("?", code)
+        dr = ol_cm.ExecuteReader
+        If Not dr.HasRows Then Return False
+        dr.Read()
+        For i As Integer = 0 To boxes.Length - 1
+            boxes(i).Text = dr(i + 1).ToString()
+        Next
+        Return True
+    End Function
 End Module
