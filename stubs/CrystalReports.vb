@@ -31,7 +31,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
         Inherits Global.System.Windows.Forms.UserControl
 
         Public Property ActiveViewIndex As Integer
-        Friend ReadOnly Grid As New Global.System.Windows.Forms.DataGridView With {.Dock = Global.System.Windows.Forms.DockStyle.Fill, .ReadOnly = True}
+        Friend ReadOnly Grid As New Global.System.Windows.Forms.DataGridView With {.Dock = Global.System.Windows.Forms.DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
         Private source As Object
 
         Public Sub New()

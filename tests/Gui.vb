@@ -32,8 +32,8 @@ Friend Module Gui
         Dim failure As Exception = Nothing
         Using done As New ManualResetEventSlim
             work.Add(Sub()
+                         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
                          Try
-                             Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
                              IO.Directory.CreateDirectory(folder)
                              IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db1.mdb"), IO.Path.Combine(folder, "db1.mdb"))
                              AppDomain.CurrentDomain.SetData("DataDirectory", folder)
@@ -47,6 +47,7 @@ Friend Module Gui
                                  Dim form As Form = TryCast(field.GetValue(Forms), Form)
                                  If form IsNot Nothing Then form.Dispose()
                              Next
+                             IO.Directory.Delete(folder, True)
                              done.Set()
                          End Try
                      End Sub)

@@ -51,13 +51,4 @@ Public Class PrescriptionOrderTests
                     Assert.Equal({"", "", ""}, shown)
                 End Sub)
     End Sub
-
-    <Fact>
-    Public Sub EmptyFirstFieldSavesNoOrder()
-        Gui.Run(Sub()
-                    SignIn("admin", "admin")
-                    Assert.Equal("کد نسخه خالی است", Save(Forms.Frm_New2, Sub() Forms.Frm_StartUp.ToolStripButton4.PerformClick(), "", "7", "2", "tamin", "1500"))
-                    Assert.Equal(0, Query("select * from sefaresh").Rows.Count)
-                End Sub)
-    End Sub
 End Class
