@@ -23,11 +23,15 @@ Public Class SignInTests
     End Sub
 
     <Fact>
-    Public Sub MessageBoxResultIsOneForAcceptAndZeroForCancel()
+    Public Sub MessageBoxResultIsOneForAcceptAndZeroForCancelOrClose()
         Gui.Run(Sub()
                     Answer(Sub() Global.dragstore.Module1.Msgbox_Custom("?", 2, 3, "t"))
                     Assert.Equal(1, Global.dragstore.Module1.Msgbox_Custom_Result)
                     Answer(Sub() Global.dragstore.Module1.Msgbox_Custom("?", 2, 3, "t"), cancel:=True)
+                    Assert.Equal(0, Global.dragstore.Module1.Msgbox_Custom_Result)
+                    Answer(Sub() Global.dragstore.Module1.Msgbox_Custom("?", 2, 3, "t"))
+                    WhenShown(Sub() Forms.Frm_Msgbox.Close())
+                    Global.dragstore.Module1.Msgbox_Custom("?", 2, 3, "t")
                     Assert.Equal(0, Global.dragstore.Module1.Msgbox_Custom_Result)
                 End Sub)
     End Sub

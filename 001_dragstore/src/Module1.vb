@@ -25,7 +25,6 @@ Module Module1
         Frm_Msgbox.PicBox_Info.Visible = (icon = 1)
         Frm_Msgbox.PicBox_Error.Visible = (icon = 2)
         Frm_Msgbox.PicBox_Question.Visible = (icon = 3)
-        Msgbox_Custom_Result = 0
         Frm_Msgbox.ShowDialog()
     End Sub
 
