@@ -108,6 +108,7 @@ Public Class Frm_StartUp
     ''' raised.
     ''' </summary>
     Private Sub m12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m12.Click
+        NotifyIcon1.Dispose()
         End
     End Sub
 
