@@ -11,7 +11,7 @@ Public Class Form1
 
         ' When run from bin\Debug, drop the last ten characters "\bin\Debug" so d.rpt is read from
         ' the project folder, e.g. "C:\p\bin\Debug" becomes "C:\p".
-        If path.Substring(path.Length - 9) = "bin\Debug" Then path = path.Substring(0, path.Length - 10)
+        If path.EndsWith("bin\Debug") Then path = path.Substring(0, path.Length - 10)
 
         path = path & "\d.rpt"
 
@@ -24,6 +24,7 @@ Public Class Form1
         rpt.SetDataSource(dts)
 
         CrystalReportViewer1.ReportSource = rpt
+        AddHandler FormClosed, Sub() rpt.Dispose()
 
     End Sub
 

@@ -11,7 +11,7 @@ Public Class Frm_Rpt2
 
         ' Drops the trailing "\bin\Debug" (10 characters) so debug runs find sefaresh.rpt in the
         ' project folder rather than beside the executable.
-        If Sourcepath.Substring(Sourcepath.Length - 9) = "bin\Debug" Then Sourcepath = Sourcepath.Substring(0, Sourcepath.Length - 10)
+        If Sourcepath.EndsWith("bin\Debug") Then Sourcepath = Sourcepath.Substring(0, Sourcepath.Length - 10)
         Sourcepath += "\sefaresh.rpt"
 
         Dim MyRpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -24,6 +24,7 @@ Public Class Frm_Rpt2
         ' This replaces the sefaresh1 report set by the designer with the one just loaded and
         ' filled.
         CrystalReportViewer1.ReportSource = MyRpt
+        AddHandler FormClosed, Sub() MyRpt.Dispose()
 
 
     End Sub

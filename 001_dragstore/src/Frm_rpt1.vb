@@ -8,7 +8,7 @@ Public Class Frm_rpt1
 
         ' Cutting 10 characters drops "bin\Debug" and its leading backslash, so a debug run loads
         ' the report from the project folder: C:\app\bin\Debug becomes C:\app.
-        If Sourcepath.Substring(Sourcepath.Length - 9) = "bin\Debug" Then Sourcepath = Sourcepath.Substring(0, Sourcepath.Length - 10)
+        If Sourcepath.EndsWith("bin\Debug") Then Sourcepath = Sourcepath.Substring(0, Sourcepath.Length - 10)
         Sourcepath += "\noske.rpt"
 
         Dim MyRpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -19,6 +19,7 @@ Public Class Frm_rpt1
         MyRpt.SetDataSource(Ds)
 
         CrystalReportViewer1.ReportSource = MyRpt
+        AddHandler FormClosed, Sub() MyRpt.Dispose()
     End Sub
     Private Function fncGetData() As DataSet
         Dim cn As New OleDbConnection
