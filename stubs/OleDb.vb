@@ -46,7 +46,7 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        ' Rows are read at once, as Jet leaves no lock behind an unclosed reader.
+        ' Rows are read at once; the reader hands them out until it is closed.
         Public Function ExecuteReader() As OleDbDataReader
             Dim table As New DataTable
             Using reader As SqliteDataReader = ToSqlite().ExecuteReader()
@@ -95,6 +95,10 @@ Namespace Global.System.Data.OleDb
             position += 1
             Return position < rows.Count
         End Function
+
+        Public Sub Close()
+            position = rows.Count
+        End Sub
 
         Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get

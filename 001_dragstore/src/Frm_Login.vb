@@ -18,9 +18,11 @@ Public Class Frm_Login
             ' Any matching row signs the user in.
             If dr.HasRows Then
                 dr.Read()
+                dr.Close()
                 Me.Visible = False
                 Frm_StartUp.Show()
             Else
+                dr.Close()
                 Msgbox_Custom("شناسه کاربری/واژه عبور وارد شده معتبر نیست", 1, 2, "ورود غیر مجاز")
                 Exit Sub
             End If

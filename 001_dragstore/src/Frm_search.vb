@@ -68,6 +68,7 @@ Public Class Frm_search
                     Frm_New.DataGridView1.DataSource = ds.Tables("drags")
                 End If
         End Select
+        dr.Close()
         ' Closing a modal dialog only hides it and keeps this instance; unlike Hide, it also lets
         ' Mono enable again the windows that ShowDialog disabled.
         Me.Close()

@@ -47,11 +47,12 @@ Module Module1
         ol_cm = New OleDbCommand(sql, ol_cn)
         ol_cm.Parameters.AddWithValue("?", code)
         dr = ol_cm.ExecuteReader
-        If Not dr.HasRows Then Return False
+        If Not dr.HasRows Then dr.Close() : Return False
         dr.Read()
         For i As Integer = 0 To boxes.Length - 1
             boxes(i).Text = dr(i + 1).ToString()
         Next
+        dr.Close()
         Return True
     End Function
 End Module
