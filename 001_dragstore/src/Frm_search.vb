@@ -7,9 +7,9 @@ Public Class Frm_search
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        ' i11 holds the index of the last box ticked or unticked: 0 name, 1 quantity, 2 price, 3
-        ' maker.
-        Select Case i11
+        ' search_field holds the index of the last box ticked or unticked: 0 name, 1 quantity, 2
+        ' price, 3 maker.
+        Select Case search_field
             Case 0
                 ol_cm = New OleDbCommand(" select * from drags where  namedrag like ? ", ol_cn)
                 ' OleDb parameters are positional, so the "?" name is ignored. The trailing %
@@ -81,18 +81,18 @@ Public Class Frm_search
             TextBox2.Enabled = False
             TextBox3.Enabled = False
             ' Unticking a ticked box raises its CheckedChanged, whose else branch disables Button6
-            ' and sets i11 to its own index. These lines must therefore run before i11 and Button6
-            ' are set below. Only one box stays ticked.
+            ' and sets search_field to its own index. These lines must therefore run before
+            ' search_field and Button6 are set below. Only one box stays ticked.
             CheckBox1.CheckState = CheckState.Unchecked
             CheckBox2.CheckState = CheckState.Unchecked
             CheckBox3.CheckState = CheckState.Unchecked
-            i11 = 0
+            search_field = 0
             Button6.Enabled = True
             TextBox0.Focus()
         Else
-            ' i11 keeps its value, and the disabled Button6 is what stops a search with nothing
-            ' ticked.
-            i11 = 0
+            ' search_field still names this box, and the disabled Button6 is what stops a search
+            ' with nothing ticked.
+            search_field = 0
             Button6.Enabled = False
             TextBox0.Enabled = False
             CheckBox0.CheckState = CheckState.Unchecked
@@ -107,12 +107,12 @@ Public Class Frm_search
             CheckBox2.CheckState = CheckState.Unchecked
             CheckBox3.CheckState = CheckState.Unchecked
             TextBox1.Enabled = True
-            i11 = 1
+            search_field = 1
             Button6.Enabled = True
             TextBox1.Focus()
         Else
             Button6.Enabled = False
-            i11 = 1
+            search_field = 1
             TextBox1.Enabled = False
             CheckBox1.CheckState = CheckState.Unchecked
         End If
@@ -126,12 +126,12 @@ Public Class Frm_search
             CheckBox1.CheckState = CheckState.Unchecked
             CheckBox3.CheckState = CheckState.Unchecked
             TextBox2.Enabled = True
-            i11 = 2
+            search_field = 2
             Button6.Enabled = True
             TextBox2.Focus()
         Else
             Button6.Enabled = False
-            i11 = 2
+            search_field = 2
             TextBox2.Enabled = False
             CheckBox2.CheckState = CheckState.Unchecked
         End If
@@ -145,12 +145,12 @@ Public Class Frm_search
             CheckBox1.CheckState = CheckState.Unchecked
             CheckBox2.CheckState = CheckState.Unchecked
             TextBox3.Enabled = True
-            i11 = 3
+            search_field = 3
             Button6.Enabled = True
             TextBox3.Focus()
         Else
             Button6.Enabled = False
-            i11 = 3
+            search_field = 3
             TextBox3.Enabled = False
             CheckBox3.CheckState = CheckState.Unchecked
         End If

@@ -9,7 +9,7 @@ Module Module1
     Public dr As OleDbDataReader
     Public ol_da As OleDbDataAdapter
     Public ds As DataSet
-    Public i11 As Integer
+    Public search_field As Integer
     Public m110 As Boolean
     Public Msgbox_Custom_Result As Integer
 
